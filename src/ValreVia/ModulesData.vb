@@ -435,7 +435,7 @@ Public Class ModulesData
                     DefineOptions(64, 0) = New Object() {"00000001", "00000000", Color.Violet, "Linear Receiver Output Implemented (see SFF-8431). Value of zero identifies a conventional limiting (or unspecified) receiver output."}
                     DefineOptions(64, 1) = New Object() {"00000001", "00000001", Color.Violet, "Linear Receiver Output Implemented (see SFF-8431). Value of one identifies a linear receiver output."}
                     DefineOptions(64, 2) = New Object() {"00000010", "00000000", Color.Lime, "Power Level Declaration (see SFF-8431). Value of zero identifies Power Level 1 (or unspecified) requirements."}
-                    DefineOptions(64, 3) = New Object() {"00000010", "00000010", Color.Lime, "Power Level Declaration (see SFF-8431). Value of zero identifies Power Level 1 (or unspecified) requirements."}
+                    DefineOptions(64, 3) = New Object() {"00000010", "00000010", Color.Lime, "Power Level Declaration (see SFF-8431). Value of one identifies Power Level 2 requirements."}
                     DefineOptions(64, 4) = New Object() {"00000100", "00000000", Color.Yellow, "Cooled Transceiver Declaration (see SFF-8431). Value of zero identifies a conventional uncooled (or unspecified) laser implementation."}
                     DefineOptions(64, 5) = New Object() {"00000100", "00000100", Color.Yellow, "Cooled Transceiver Declaration (see SFF-8431). Value of one identifies a cooled laser transmitter implementation."}
 
