@@ -16,8 +16,13 @@ Public Class AboutForm
     End Sub
 
     Private Sub WebSiteLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebSiteLink.LinkClicked
-        ' This address also appears as WebSiteLink.Text in the designer; keep both in step.
-        System.Diagnostics.Process.Start("http://www.transceiver-tools.example")
+        ' This address also appears as WebSiteLink.Text in the designer; keep them in step.
+        Try
+            System.Diagnostics.Process.Start("http://www.transceiver-tools.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono no longer hands an address to the desktop; xdg-open does.
+            System.Diagnostics.Process.Start("xdg-open", "http://www.transceiver-tools.example")
+        End Try
     End Sub
 End Class
 End Namespace
