@@ -16,7 +16,7 @@ Public Class AboutForm
     End Sub
 
     Private Sub WebSiteLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebSiteLink.LinkClicked
-        ' This address also appears as WebSiteLink.Text in the designer; keep them in step.
+        ' This address also appears as WebSiteLink.Text in the designer; keep both in step.
         Try
             System.Diagnostics.Process.Start("http://www.transceiver-tools.example")
         Catch ex As System.ComponentModel.Win32Exception
